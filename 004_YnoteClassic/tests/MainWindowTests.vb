@@ -114,6 +114,14 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
+    Public Sub WordWrapTurnsOffAndBackOn()
+        main.WordWrapToolStripMenuItem1.PerformClick()
+        Assert.False(main.TextBox1.WordWrap)
+        main.WordWrapToolStripMenuItem1.PerformClick()
+        Assert.True(main.TextBox1.WordWrap)
+    End Sub
+
+    <Fact>
     Public Sub TimeDateIsInsertedAtTheCaret()
         main.TextBox1.Text = "at "
         main.TextBox1.SelectionStart = 3
@@ -131,5 +139,20 @@ Public Class MainWindowTests
         main.TextBox1.SelectedText = vbCrLf & "cd"
         Assert.Equal("6", main.ToolStripStatusLabel4.Text)
         Assert.Equal(firstLine + 1, CInt(main.ToolStripStatusLabel1.Text))
+    End Sub
+
+    <Fact>
+    Public Sub StartWithAFileLoadsItAndShowsItsPathAndSize()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "ynote start test.txt")
+        IO.File.WriteAllText(file, "one" & vbLf & "two" & vbLf)
+        ' StartProbe shows Form1 in a process of its own, whose command line names the file.
+        Dim start As New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "YnoteClassic.Tests.exe") & """ """ & file & """")
+        start.UseShellExecute = False
+        start.RedirectStandardOutput = True
+        Using probe As Process = Process.Start(start)
+            Dim shown As String = probe.StandardOutput.ReadToEnd()
+            probe.WaitForExit()
+            Assert.EndsWith("SS Ynote Classic - " & file & vbLf & "8" & vbLf & "one" & vbCrLf & "two" & vbCrLf, shown)
+        End Using
     End Sub
 End Class

@@ -200,10 +200,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub WordWrapToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WordWrapToolStripMenuItem1.Click
-        If WordwrapToolStripMenuItem.Checked = True Then
+        If WordWrapToolStripMenuItem1.Checked = True Then
             TextBox1.WordWrap = True
 
-        ElseIf WordwrapToolStripMenuItem.Checked = False Then
+        ElseIf WordWrapToolStripMenuItem1.Checked = False Then
             TextBox1.WordWrap = False
 
         End If
@@ -331,13 +331,13 @@ Partial Public Class Form1
         End If
 
         ' The size is read only when the startup file produced text. An empty file, or no
-        ' argument, leaves the label as designed.
+        ' argument, leaves the document size label (ToolStripStatusLabel4) as designed.
         If TextBox1.Text <> "" Then
             Dim di As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(whata)
             Console.WriteLine(di.Length)
             ' di.Length is the size on disk in bytes, so it does not count the CRLF that the load
             ' loop adds.
-            ToolStripStatusLabel1.Text = di.Length
+            ToolStripStatusLabel4.Text = di.Length
         End If
     End Sub
 
