@@ -35,7 +35,8 @@ namespace Scripting
                 // missing third argument or any other value runs it hidden.
                 if (arguments.Length > 2 && arguments[2] == "false")
                 {
-                    Process.Start(_processinfo);
+                    // Nothing waits on the visible process, so its handle is released at once.
+                    using (Process.Start(_processinfo)) { }
                     return;
                 }
 
@@ -50,6 +51,9 @@ namespace Scripting
                 Process process = Process.Start(_processinfo);
                 string output = "";
                 string error = "";
+                // The error text is read alongside the output, so that neither pipe fills up and
+                // blocks the build.
+                var error_read = process.StandardError.ReadToEndAsync();
 
                 using (StreamReader output_reader = process.StandardOutput)
                 {
@@ -59,8 +63,9 @@ namespace Scripting
                 }
                 using (StreamReader error_reader = process.StandardError)
                 {
-                    error = error_reader.ReadToEnd();
+                    error = error_read.Result;
                 }
+                process.Dispose();
 
                 string result = "Build Finished\r\n";
 
