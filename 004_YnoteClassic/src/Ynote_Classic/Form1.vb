@@ -10,7 +10,7 @@ Partial Public Class Form1
 
     Private Sub NewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click
         ' Only Yes clears the document. No, or closing the box, keeps the text.
-        Dim response As MsgBoxResult = MsgBox("Would you like to start a new document?", MsgBoxStyle.YesNo, MsgBoxStyle.MsgBoxHelp)
+        Dim response As MsgBoxResult = MsgBox("Would you like to start a new document?", MsgBoxStyle.YesNo Or MsgBoxStyle.MsgBoxHelp)
         If response = MsgBoxResult.Yes Then
             TextBox1.Clear()
             TextBox1.Text = ""
@@ -45,10 +45,11 @@ Partial Public Class Form1
                     open = open & strread & vbCrLf
                 End While
                 ' The text box is replaced only after the whole file has been read. Any error in
-                ' FileOpen or the loop is swallowed by the empty Catch and leaves the current text
-                ' as it was.
+                ' FileOpen or the loop is shown and leaves the current text and title as they were.
                 TextBox1.Text = open
-            Catch
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+                Exit Sub
             Finally
                 FileClose(1)
             End Try
@@ -68,8 +69,9 @@ Partial Public Class Form1
             ' OpenMode.Output creates the file, or truncates an existing one, before anything is
             ' written.
             FileOpen(1, whatever.FileName, OpenMode.Output)
-            ' PrintLine writes the text followed by a line terminator.
-            PrintLine(1, TextBox1.Text)
+            ' Print writes the text alone, so a loaded text, which ends with a line break, is saved
+            ' with no line added.
+            Print(1, TextBox1.Text)
             FileClose(1)
         End If
         Me.Text = "SS Ynote Classic - " & whatever.FileName
@@ -126,8 +128,9 @@ Partial Public Class Form1
 
         Dim font As New FontDialog
         Try
-            font.ShowDialog()
-            TextBox1.Font = font.Font
+            If font.ShowDialog() = DialogResult.OK Then
+                TextBox1.Font = font.Font
+            End If
         Catch ex As Exception
         End Try
     End Sub
@@ -135,8 +138,9 @@ Partial Public Class Form1
     Private Sub ColourToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ColourToolStripMenuItem.Click
         Dim colour As New ColorDialog
         Try
-            colour.ShowDialog()
-            TextBox1.ForeColor = colour.Color
+            If colour.ShowDialog() = DialogResult.OK Then
+                TextBox1.ForeColor = colour.Color
+            End If
 
         Catch ex As Exception
 
@@ -426,7 +430,6 @@ Partial Public Class Form1
         BrowndadToolStripMenuItem.Checked = False
         RisingSunToolStripMenuItem.Checked = True
         YnoteToolStripMenuItem.Checked = False
-        RisingSunToolStripMenuItem.Checked = False
     End Sub
 
     Private Sub YnoteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles YnoteToolStripMenuItem.Click
