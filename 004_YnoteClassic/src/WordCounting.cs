@@ -18,8 +18,8 @@ static class WordCounting {
 			}
 		}
 
-		// Count the first word.
-		if (s.Length > 2)
+		// Count the first word, when the text begins with one.
+		if (s.Length > 0 && (char.IsLetterOrDigit(s[0]) || char.IsPunctuation(s[0])))
 			wordCount++;
 
 		return wordCount;
