@@ -141,18 +141,46 @@ Public Class MainWindowTests
         Assert.Equal(firstLine + 1, CInt(main.ToolStripStatusLabel1.Text))
     End Sub
 
+    ''' <summary>Runs StartProbe, which shows Form1 in a process of its own, with the given arguments.</summary>
+    Private Shared Function Probe(ByVal arguments As String) As String
+        Dim start As New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "YnoteClassic.Tests.exe") & """ " & arguments)
+        start.UseShellExecute = False
+        start.RedirectStandardOutput = True
+        Using started As Process = Process.Start(start)
+            Dim shown As String = started.StandardOutput.ReadToEnd()
+            started.WaitForExit()
+            Return shown
+        End Using
+    End Function
+
     <Fact>
     Public Sub StartWithAFileLoadsItAndShowsItsPathAndSize()
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "ynote start test.txt")
         IO.File.WriteAllText(file, "one" & vbLf & "two" & vbLf)
-        ' StartProbe shows Form1 in a process of its own, whose command line names the file.
-        Dim start As New ProcessStartInfo("mono", """" & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "YnoteClassic.Tests.exe") & """ """ & file & """")
-        start.UseShellExecute = False
-        start.RedirectStandardOutput = True
-        Using probe As Process = Process.Start(start)
-            Dim shown As String = probe.StandardOutput.ReadToEnd()
-            probe.WaitForExit()
-            Assert.EndsWith("SS Ynote Classic - " & file & vbLf & "8" & vbLf & "one" & vbCrLf & "two" & vbCrLf, shown)
-        End Using
+        Assert.EndsWith("SS Ynote Classic - " & file & vbLf & "8" & vbLf & "one" & vbCrLf & "two" & vbCrLf, Probe("""" & file & """"))
+    End Sub
+
+    <Fact>
+    Public Sub SaveWithNoStartFileAsksWhereToWrite()
+        IO.File.Delete(StartProbe.SaveAsFile)
+        Probe("")
+        Assert.Equal("typed", IO.File.ReadAllText(StartProbe.SaveAsFile))
+    End Sub
+
+    <Fact>
+    Public Sub PrintPrintsEveryPageOnOkAndKeepsTheDocument()
+        main.TextBox1.Text = String.Join(vbCrLf, Enumerable.Range(1, 200).Select(Function(line) "line " & line))
+        Dim document As String = main.TextBox1.Text
+        Dialogs.AnswerNext(Sub(dialog) dialog.Close())
+        main.PrintToolStripMenuItem.PerformClick()
+        Assert.Equal(document, main.TextBox1.Text)
+
+        ' The pages go to a preview in place of the printer's paper.
+        Dim pages As New Printing.PreviewPrintController
+        main.PrintDocument1.PrintController = pages
+        Dialogs.AnswerNext(Sub(dialog) CType(dialog.AcceptButton, Button).PerformClick())
+        main.PrintToolStripButton.PerformClick()
+        Assert.Equal(document, main.TextBox1.Text)
+        Assert.True(pages.GetPreviewPageInfo().Length > 1)
     End Sub
 End Class

@@ -39,10 +39,15 @@ Public Class OutsideProgramTests
     <Fact>
     Public Sub SSTranslatorStartsTheTranslateProgram()
         Assert.Equal(1, StartedBy(main.SSTranslatorToolStripMenuItem, "Translate\SS Translate.exe"))
+        ' Also from another working directory, as when a document elsewhere is opened with Ynote.
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
+        Assert.Equal(1, StartedBy(main.SSTranslatorToolStripMenuItem, "Translate\SS Translate.exe"))
     End Sub
 
     <Fact>
     Public Sub CalculatorStartsOneCalculatorProgram()
+        Assert.Equal(1, StartedBy(main.MicrosoftCalculatorToolStripMenuItem, "CAL\calc.exe"))
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
         Assert.Equal(1, StartedBy(main.MicrosoftCalculatorToolStripMenuItem, "CAL\calc.exe"))
     End Sub
 

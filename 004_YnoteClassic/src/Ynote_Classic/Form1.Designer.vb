@@ -85,6 +85,7 @@ Partial Class Form1
         Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator
         Me.TextBox1 = New System.Windows.Forms.TextBox
         Me.PrintDialog1 = New System.Windows.Forms.PrintDialog
+        Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
         Me.PageSetupDialog1 = New System.Windows.Forms.PageSetupDialog
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -671,6 +672,7 @@ Partial Class Form1
         '
         Me.PrintDialog1.AllowSelection = True
         Me.PrintDialog1.AllowSomePages = True
+        Me.PrintDialog1.Document = Me.PrintDocument1
         Me.PrintDialog1.PrintToFile = True
         Me.PrintDialog1.UseEXDialog = True
         '
@@ -1252,6 +1254,7 @@ Partial Class Form1
     Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
     Friend WithEvents PageSetupDialog1 As System.Windows.Forms.PageSetupDialog
     Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

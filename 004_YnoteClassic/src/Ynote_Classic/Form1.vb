@@ -79,13 +79,35 @@ Partial Public Class Form1
 
     Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         Try
-            PrintDialog1.ShowDialog()
-            TextBox1.Text = PrintDialog1.PrintToFile
+            ' Only OK prints. The dialog's choices go to PrintDocument1, whose PrintPage handler
+            ' draws the text.
+            If PrintDialog1.ShowDialog() = DialogResult.OK Then
+                PrintDocument1.Print()
+            End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
 
+    End Sub
+
+    ' The part of the document that is still to be printed.
+    Private toPrint As String
+
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        toPrint = TextBox1.Text
+    End Sub
+
+    ''' <summary>
+    ''' Draws as much of the rest of the document as fits within the page's margins.
+    ''' </summary>
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim fitted, lines As Integer
+        e.Graphics.MeasureString(toPrint, TextBox1.Font, e.MarginBounds.Size, StringFormat.GenericTypographic, fitted, lines)
+        e.Graphics.DrawString(toPrint, TextBox1.Font, Brushes.Black, e.MarginBounds, StringFormat.GenericTypographic)
+        toPrint = toPrint.Substring(fitted)
+        ' A page that takes nothing ends the print, so it cannot go on without end.
+        e.HasMorePages = fitted > 0 AndAlso toPrint <> ""
     End Sub
 
     Private Sub TextToSpeechToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextToSpeechToolStripMenuItem.Click
@@ -346,9 +368,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SSTranslatorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SSTranslatorToolStripMenuItem.Click
-        ' The relative path resolves against the current working directory, which is not always
-        ' the program's folder.
-        Process.Start("Translate\SS Translate.exe")
+        ' The path is taken from the program's folder, whatever the current working directory.
+        Process.Start(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Translate\SS Translate.exe"))
     End Sub
 
     Private Sub TimeDateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimeDateToolStripMenuItem.Click
