@@ -31,8 +31,6 @@ Public Class CompileDocumentationWriter
     End Function
 
     Public Sub INT()
-        Dim num As String = ""
-
         Dim readerSettings As New XmlReaderSettings()
         ' With no resolver, the DTD is parsed but no external DTD or entity files are fetched.
         readerSettings.DtdProcessing = DtdProcessing.Parse
