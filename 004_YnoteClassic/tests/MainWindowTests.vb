@@ -178,7 +178,7 @@ Public Class MainWindowTests
         ' The pages go to a preview in place of the printer's paper.
         Dim pages As New Printing.PreviewPrintController
         main.PrintDocument1.PrintController = pages
-        Dialogs.AnswerNext(Sub(dialog) CType(dialog.AcceptButton, Button).PerformClick())
+        Dialogs.AnswerNext(Sub(dialog) dialog.AcceptButton.PerformClick())
         main.PrintToolStripButton.PerformClick()
         Assert.Equal(document, main.TextBox1.Text)
         Assert.True(pages.GetPreviewPageInfo().Length > 1)

@@ -13,7 +13,7 @@ Module StartProbe
             main.TextBox1.Text = "typed"
             Dialogs.AnswerNext(Sub(dialog)
                                    dialog.ActiveControl.Text = SaveAsFile
-                                   CType(dialog.AcceptButton, Button).PerformClick()
+                                   dialog.AcceptButton.PerformClick()
                                End Sub)
             main.SaveToolStripMenuItem1.PerformClick()
         End If
