@@ -9,8 +9,8 @@ Public Class ObjectParser
     End Function
     Public Sub initialize()
         ' This runs on a new instance, not on this one.
-        Dim parse As New PRINETOR.BatchMan.Parser.ObjectParser
-        parse.parse("")
+        Dim parser As New PRINETOR.BatchMan.Parser.ObjectParser
+        parser.parse("")
     End Sub
     Public Sub parseechooff(ByVal sourcecode As String)
 

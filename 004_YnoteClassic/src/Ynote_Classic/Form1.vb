@@ -21,32 +21,32 @@ Partial Public Class Form1
     ''' Reads the chosen file line by line into the text box and shows its path in the title bar.
     ''' </summary>
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
-        Dim whatever As New OpenFileDialog
+        Dim dialog As New OpenFileDialog
         Dim strread As String
-        Dim open As String = ""
+        Dim contents As String = ""
         ' Each filter is a label|pattern pair. The first pair, text documents, is selected when
         ' the dialog opens.
-        whatever.Filter = "Text Documents (*.txt)|*.txt|XML Document|*.xml|HTML Document|*.html|Qbasic coding|*.bas|VBscript|*.vb|CSS style sheet|*.css|C coding|*.C|C++ Coding|*.cpp|All files|*.*"
-        whatever.ShowDialog()
+        dialog.Filter = "Text Documents (*.txt)|*.txt|XML Document|*.xml|HTML Document|*.html|Qbasic coding|*.bas|VBscript|*.vb|CSS style sheet|*.css|C coding|*.C|C++ Coding|*.cpp|All files|*.*"
+        dialog.ShowDialog()
 
         ' A cancelled dialog leaves FileName empty, so nothing is read. The title below is still
         ' set, to the prefix alone.
-        If whatever.FileName <> "" Then
+        If dialog.FileName <> "" Then
             Try
                 ' File number 1 is shared with the Save As handler and the startup load, so each
                 ' must close it before another can open it. The Finally block closes it even when
                 ' the read fails.
-                FileOpen(1, whatever.FileName, OpenMode.Input)
+                FileOpen(1, dialog.FileName, OpenMode.Input)
                 While Not EOF(1)
                     ' LineInput strips each line's terminator and the loop adds vbCrLf back after
                     ' every line. A file holding "a" LF "b" loads as "a" CRLF "b" CRLF, so every
                     ' loaded text ends with a line break.
                     strread = LineInput(1)
-                    open = open & strread & vbCrLf
+                    contents = contents & strread & vbCrLf
                 End While
                 ' The text box is replaced only after the whole file has been read. Any error in
                 ' FileOpen or the loop is shown and leaves the current text and title as they were.
-                TextBox1.Text = open
+                TextBox1.Text = contents
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Exclamation)
                 Exit Sub
@@ -54,27 +54,27 @@ Partial Public Class Form1
                 FileClose(1)
             End Try
         End If
-        Me.Text = "SS Ynote Classic - " & whatever.FileName
+        Me.Text = "SS Ynote Classic - " & dialog.FileName
     End Sub
 
     ''' <summary>
     ''' Writes the whole text box to the chosen file and shows the path in the title bar.
     ''' </summary>
     Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click
-        Dim whatever As New SaveFileDialog
-        whatever.Filter = "Text Document (*.txt)|*.txt |HTML Document (*.html)|*.html|Java file (*.java)|*.java|Visual Basic file (*.vb)|*.vb|Configuration file (*.ini)|*.ini|C file (*.c)|*.c|C++ File|*.cpp|All files (*.*)|*.*"
+        Dim dialog As New SaveFileDialog
+        dialog.Filter = "Text Document (*.txt)|*.txt |HTML Document (*.html)|*.html|Java file (*.java)|*.java|Visual Basic file (*.vb)|*.vb|Configuration file (*.ini)|*.ini|C file (*.c)|*.c|C++ File|*.cpp|All files (*.*)|*.*"
 
-        whatever.ShowDialog()
-        If whatever.FileName <> "" Then
+        dialog.ShowDialog()
+        If dialog.FileName <> "" Then
             ' OpenMode.Output creates the file, or truncates an existing one, before anything is
             ' written.
-            FileOpen(1, whatever.FileName, OpenMode.Output)
+            FileOpen(1, dialog.FileName, OpenMode.Output)
             ' Print writes the text alone, so a loaded text, which ends with a line break, is saved
             ' with no line added.
             Print(1, TextBox1.Text)
             FileClose(1)
         End If
-        Me.Text = "SS Ynote Classic - " & whatever.FileName
+        Me.Text = "SS Ynote Classic - " & dialog.FileName
     End Sub
 
     Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
@@ -243,29 +243,29 @@ Partial Public Class Form1
         ToolStripStatusLabel7.Text = Me.Size.Height
         ToolStripStatusLabel9.Text = Me.Size.Width
         Dim strread As String
-        Dim opens As String = ""
+        Dim contents As String = ""
         ' Command() returns everything after the program name as one string. Several arguments are
         ' therefore treated as a single path.
-        Dim whata As String = Command()
+        Dim filename As String = Command()
         ' Removing every double quote turns a quoted path with spaces, such as "my notes.txt" in
         ' quotes, into my notes.txt so FileOpen can use it.
-        whata = Replace(whata, """", "")
+        filename = Replace(filename, """", "")
         ' With no argument the editor starts empty and the startup file load is skipped.
-        If whata <> "" Then
+        If filename <> "" Then
             Try
-                FileOpen(1, whata, OpenMode.Input)
+                FileOpen(1, filename, OpenMode.Input)
                 While Not EOF(1)
                     strread = LineInput(1)
-                    opens = opens & strread & vbCrLf
+                    contents = contents & strread & vbCrLf
                 End While
-                TextBox1.Text = opens
+                TextBox1.Text = contents
             Catch
             Finally
                 FileClose(1)
 
             End Try
         End If
-        Me.Text = "SS Ynote Classic - " & whata
+        Me.Text = "SS Ynote Classic - " & filename
         YnoteClassicToolStripMenuItem1.Checked = True
         ' The blocks run in order and each one sets the full menu look, so the last checked block
         ' wins. Because Classic is always checked, it overrides this block. Only the Purpleistine,
@@ -359,7 +359,7 @@ Partial Public Class Form1
         ' The size is read only when the startup file produced text. An empty file, or no
         ' argument, leaves the document size label (ToolStripStatusLabel4) as designed.
         If TextBox1.Text <> "" Then
-            Dim di As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(whata)
+            Dim di As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(filename)
             Console.WriteLine(di.Length)
             ' di.Length is the size on disk in bytes, so it does not count the CRLF that the load
             ' loop adds.
